@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports System.IO
 Imports System.Windows.Forms
 Imports Xunit
@@ -23,6 +24,13 @@ Public Class Form3Tests
         Return form
     End Function
 
+    ''' <summary>A new empty folder, its path ending in the separator, as the path box takes it.</summary>
+    Private Shared Function NewFolder() As String
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
     <Fact>
     Public Sub MainWindowOpensWithItsResources()
         Using form = ShownForm3()
@@ -44,8 +52,7 @@ Public Class Form3Tests
 
     <Fact>
     Public Sub RecordWritesNumberedScreenshotsUntilStop()
-        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & Path.DirectorySeparatorChar
-        Directory.CreateDirectory(folder)
+        Dim folder = NewFolder()
         Try
             Using form = ShownForm3()
                 form.FileDIR.Text = folder
@@ -56,6 +63,43 @@ Public Class Form3Tests
                 Assert.True(File.Exists(folder & "0.JPEG"))
                 Assert.Equal(written.ToString(), form.FileNUM.Text)
                 Assert.False(PumpUntil(Function() Directory.GetFiles(folder).Length > written))
+            End Using
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ShowAndHideButtonsShowAndHideTheViewer()
+        Using form = ShownForm3()
+            Dim viewer = Global.ThunderFox.My.MyProject.Forms.VideoScreenWindow
+            form.Button1.PerformClick()
+            Assert.True(viewer.Visible)
+            form.Button2.PerformClick()
+            Assert.False(viewer.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PlaybackLoadsTheNumberedFilesIntoTheViewerInOrder()
+        Dim folder = NewFolder()
+        Try
+            ' Frames told apart by their widths: 0.JPEG is 1 pixel wide, 1.JPEG 2, 2.JPEG 3.
+            For number = 0 To 2
+                Using frame As New Bitmap(number + 1, 1)
+                    frame.Save(folder & number & ".JPEG")
+                End Using
+            Next
+            Using form = ShownForm3()
+                Dim screen = Global.ThunderFox.My.MyProject.Forms.VideoScreenWindow.VideoScreen
+                form.FileDIR.Text = folder
+                form.CheckBox1.Checked = True
+                form.REC.PerformClick()
+                Assert.True(PumpUntil(Function() screen.Image IsNot Nothing))
+                Assert.Equal(1, screen.Image.Width)
+                Assert.True(PumpUntil(Function() screen.Image.Width = 2))
+                form.STP.PerformClick()
+                Assert.Equal("2", form.FileNUM.Text)
             End Using
         Finally
             Directory.Delete(folder, True)
