@@ -18,11 +18,13 @@ Public Class Form3
             Dim Fullshot As New Bitmap(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
             Dim FullshotHD As Graphics = Graphics.FromImage(Fullshot)
             FullshotHD.CopyFromScreen(New Point(0, 0), New Point(0, 0), ScreenSize)
+            FullshotHD.Dispose()
             Dim FDIR As String = FileDIR.Text 'PATH
             Dim FNUM As String = FileNUM.Text ' NUMBER
             Dim FTYPE As String = FileTYPE.Text 'TYPE
             FileNUM.Text += 1
             Fullshot.Save(FDIR & FNUM & FTYPE)
+            Fullshot.Dispose()
         End If
     End Sub
 

@@ -31,6 +31,15 @@ Public Class Form3Tests
         Return folder
     End Function
 
+    ''' <summary>Frames 0.JPEG on, told apart by their widths: 0.JPEG is 1 pixel wide, 1.JPEG 2 and on.</summary>
+    Private Shared Sub WriteFrames(folder As String, count As Integer)
+        For number = 0 To count - 1
+            Using frame As New Bitmap(number + 1, 1)
+                frame.Save(folder & number & ".JPEG")
+            End Using
+        Next
+    End Sub
+
     <Fact>
     Public Sub MainWindowOpensWithItsResources()
         Using form = ShownForm3()
@@ -70,6 +79,30 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
+    Public Sub RecordReleasesEachScreenshotItSaves()
+        Dim folder = NewFolder()
+        Try
+            Using form = ShownForm3()
+                Dim frameBytes As Long = Screen.PrimaryScreen.Bounds.Width * Screen.PrimaryScreen.Bounds.Height * 4
+                Dim process = Diagnostics.Process.GetCurrentProcess()
+                form.FileDIR.Text = folder
+                form.INT10.PerformClick()
+                form.REC.PerformClick()
+                Assert.True(PumpUntil(Function() File.Exists(folder & "1.JPEG")))
+                process.Refresh()
+                Dim before = process.WorkingSet64
+                Assert.True(PumpUntil(Function() File.Exists(folder & "13.JPEG")))
+                form.STP.PerformClick()
+                process.Refresh()
+                ' Twelve more frames; kept undisposed they would hold at least twelve screens of memory.
+                Assert.InRange(process.WorkingSet64 - before, Long.MinValue, 6 * frameBytes)
+            End Using
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ShowAndHideButtonsShowAndHideTheViewer()
         Using form = ShownForm3()
             Dim viewer = Global.ThunderFox.My.MyProject.Forms.VideoScreenWindow
@@ -84,12 +117,7 @@ Public Class Form3Tests
     Public Sub PlaybackLoadsTheNumberedFilesIntoTheViewerInOrder()
         Dim folder = NewFolder()
         Try
-            ' Frames told apart by their widths: 0.JPEG is 1 pixel wide, 1.JPEG 2, 2.JPEG 3.
-            For number = 0 To 2
-                Using frame As New Bitmap(number + 1, 1)
-                    frame.Save(folder & number & ".JPEG")
-                End Using
-            Next
+            WriteFrames(folder, 3)
             Using form = ShownForm3()
                 Dim screen = Global.ThunderFox.My.MyProject.Forms.VideoScreenWindow.VideoScreen
                 form.FileDIR.Text = folder
