@@ -12,7 +12,12 @@ Public Class Form3
             ' The number is read before incrementing, so files run "C:\ThunderFox\0.JPEG",
             ' "1.JPEG" and on; non-numeric text here throws.
             FileNUM.Text += 1
-            VideoScreenWindow.VideoScreen.Load(FDIR & FNUM & FTYPE)
+            Try
+                VideoScreenWindow.VideoScreen.Load(FDIR & FNUM & FTYPE)
+            Catch ex As System.IO.FileNotFoundException
+                ' No file with this number: the frames have run out, so playback stops.
+                RECscreen.Enabled = False
+            End Try
         Else
             Dim ScreenSize As New Size(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
             Dim Fullshot As New Bitmap(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)

@@ -133,4 +133,22 @@ Public Class Form3Tests
             Directory.Delete(folder, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub PlaybackStopsAfterTheLastFile()
+        Dim folder = NewFolder()
+        Try
+            WriteFrames(folder, 2)
+            Using form = ShownForm3()
+                Dim screen = Global.ThunderFox.My.MyProject.Forms.VideoScreenWindow.VideoScreen
+                form.FileDIR.Text = folder
+                form.CheckBox1.Checked = True
+                form.REC.PerformClick()
+                Assert.True(PumpUntil(Function() Not form.RECscreen.Enabled))
+                Assert.Equal(2, screen.Image.Width)
+            End Using
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
 End Class
