@@ -46,17 +46,17 @@ Public Class Form3
     ''' <summary>
     ''' Interval is in milliseconds: 10 gives 100 ticks per second, 50 gives 20, 100 gives 10.
     ''' </summary>
-    Private Sub INT100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT10.Click
+    Private Sub INT10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT10.Click
         Label1.Text = "100 FPS"
         RECscreen.Interval = "10"
     End Sub
 
-    Private Sub INT500_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT50.Click
+    Private Sub INT50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT50.Click
         Label1.Text = "20 FPS"
         RECscreen.Interval = "50"
     End Sub
 
-    Private Sub INT1000_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT100.Click
+    Private Sub INT100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT100.Click
         Label1.Text = "10 FPS"
         RECscreen.Interval = "100"
     End Sub
