@@ -3,6 +3,6 @@
 ''' </summary>
 Public Class VideoScreenWindow
 
-    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub VideoScreenWindow_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     End Sub
 End Class
