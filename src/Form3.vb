@@ -48,17 +48,17 @@ Public Class Form3
     ''' </summary>
     Private Sub INT10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT10.Click
         Label1.Text = "100 FPS"
-        RECscreen.Interval = "10"
+        RECscreen.Interval = 10
     End Sub
 
     Private Sub INT50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT50.Click
         Label1.Text = "20 FPS"
-        RECscreen.Interval = "50"
+        RECscreen.Interval = 50
     End Sub
 
     Private Sub INT100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INT100.Click
         Label1.Text = "10 FPS"
-        RECscreen.Interval = "100"
+        RECscreen.Interval = 100
     End Sub
 
     Private Sub REC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles REC.Click
